@@ -30,7 +30,8 @@ Namespace Infragistics.Win.UltraWinExplorerBar
                     TextRenderer.DrawText(e.Graphics, group.Text, headerFont, row, SystemColors.ActiveCaptionText, TextFormatFlags.VerticalCenter)
                     For Each item In group.Items
                         row.Offset(0, lineHeight)
-                        TextRenderer.DrawText(e.Graphics, "    " & item.Text, Font, row, ForeColor, TextFormatFlags.VerticalCenter)
+                        Dim indented = New Rectangle(row.X + 12, row.Y, row.Width - 12, row.Height)
+                        TextRenderer.DrawText(e.Graphics, item.Text, Font, indented, ForeColor, TextFormatFlags.VerticalCenter)
                     Next
                     row.Offset(0, lineHeight)
                 Next
